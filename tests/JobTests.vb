@@ -81,7 +81,14 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job6_TravelsAsXml()
-        AssertTwoCuentas(XmlRoundTrip(TwoCuentas()).Cuentas)
+        Dim ds = TwoCuentas()
+        AssertTwoCuentas(XmlRoundTrip(ds).Cuentas)
+
+        Dim file As New StringWriter
+        ds.WriteXml(file)
+        Dim leida As New CuentasDataSet
+        leida.ReadXml(New StringReader(file.ToString()))
+        AssertTwoCuentas(leida.Cuentas)
     End Sub
 
     <Fact>
